@@ -1,0 +1,3 @@
+Public Class PrintForm
+
+End Class

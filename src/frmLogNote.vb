@@ -1,0 +1,11 @@
+Public Class frmLogNote
+    Private Sub cmdCancel_Click(sender As Object, e As EventArgs) Handles cmdCancel.Click
+        ' Clearing the text tells the log window to write no note.
+        MemoEditLogNote.Text = ""
+        Me.Hide()
+    End Sub
+
+    Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
+        Me.Hide()
+    End Sub
+End Class
