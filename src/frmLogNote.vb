@@ -2,10 +2,10 @@ Public Class frmLogNote
     Private Sub cmdCancel_Click(sender As Object, e As EventArgs) Handles cmdCancel.Click
         ' Clearing the text tells the log window to write no note.
         MemoEditLogNote.Text = ""
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

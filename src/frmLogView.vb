@@ -44,7 +44,8 @@ Public Class frmLogView
 
     Private Sub cmdAddANote_Click(sender As Object, e As EventArgs) Handles cmdAddANote.Click
 
-        ' ShowDialog returns once the note form hides itself, so its memo is still readable here.
+        ' ShowDialog returns once the note form closes itself; a closed dialog is not disposed, so its
+        ' memo is still readable here. (Hiding it instead leaves Mono's other windows disabled.)
         Dim LogNote As New frmLogNote
         LogNote.StartPosition = FormStartPosition.Manual
         LogNote.Left = Me.Left + 30
