@@ -30,7 +30,6 @@ Module modLicense
 
         dicAnswer.TryGetValue("customer_name", objValue)
         ThisLicense.UserName = CStr(objValue)
-        objValue = Nothing
         dicAnswer.TryGetValue("activations_left", objValue)
         If IsNumeric(objValue) Then
             ThisLicense.ActivationsLeft = CInt(objValue)
