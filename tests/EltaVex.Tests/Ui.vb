@@ -42,6 +42,7 @@ Module Ui
     Public Sub WhenWindowsOpen(ParamArray steps() As WindowStep)
         Dim queSteps As New Queue(Of WindowStep)(steps)
         Dim lstSeen As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim lstShown As New List(Of Form)
         Dim datDeadline As Date = Now.AddSeconds(20)
         Dim tmrWatch As New Timer With {.Interval = 50}
         AddHandler tmrWatch.Tick,
@@ -50,6 +51,8 @@ Module Ui
                     If Now > datDeadline Then
                         If Not lstSeen.Contains(frmOpen) Then frmOpen.Dispose()
                     ElseIf queSteps.Count > 0 AndAlso frmOpen.Visible AndAlso Not lstSeen.Contains(frmOpen) AndAlso queSteps.Peek().Matches(frmOpen) Then
+                        ' Acts a tick after the window shows, as a user would see it (after the program's own timers).
+                        If lstShown.Contains(frmOpen) = False Then lstShown.Add(frmOpen) : Continue For
                         lstSeen.Add(frmOpen)
                         ' Posted, so a step that opens a window of its own leaves this timer running.
                         frmOpen.BeginInvoke(queSteps.Dequeue().Act, frmOpen)
