@@ -1,7 +1,12 @@
 Public Class frmRegister
 
     Private Sub cmdPurchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPurchase.Click
-        Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("https://vendor.example"))
+        Try
+            Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("https://vendor.example"))
+        Catch ex As ComponentModel.Win32Exception
+            ' Mono on Linux finds xdg-open but no longer hands it an address to open, so ask it directly.
+            Diagnostics.Process.Start("xdg-open", "https://vendor.example")
+        End Try
     End Sub
     Private Sub LogReplaceTrialHeading()
         Try

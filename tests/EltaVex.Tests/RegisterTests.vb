@@ -62,4 +62,38 @@ Public Class RegisterTests
         Assert.False(blnValidLicense)
     End Sub
 
+    <Fact>
+    Public Sub Purchase_OpensTheVendorsSiteInTheBrowser()
+        Dim strOpened As String = IO.Path.Combine(strTempFolder, "opened")
+        Dim strBrowser As String = IO.Path.Combine(strTempFolder, "xdg-open")
+        IO.File.WriteAllText(strBrowser, "#!/bin/sh" & vbLf & "echo ""$*"" > """ & strOpened & ".tmp"" && mv """ & strOpened & ".tmp"" """ & strOpened & """" & vbLf)
+        Process.Start("chmod", "+x """ & strBrowser & """").WaitForExit()
+        Dim strPath As String = Environment.GetEnvironmentVariable("PATH")
+        Dim exPurchase As Exception = Nothing
+        Environment.SetEnvironmentVariable("PATH", strTempFolder & IO.Path.PathSeparator & strPath)
+        Try
+            Dim frmStart As EltaVex.frmMain = StartProgram("127.0.0.1", "127.0.0.2", "127.0.0.3")
+            ' Caught here, so a throwing click fails this test instead of leaving Mono's error dialog open.
+            WhenWindowsOpen(OnWindow(Of EltaVex.frmRegister)(Sub(frmRegistration)
+                                                                 Try
+                                                                     frmRegistration.cmdPurchase.PerformClick()
+                                                                 Catch ex As Exception
+                                                                     exPurchase = ex
+                                                                 End Try
+                                                                 frmRegistration.Close()
+                                                             End Sub))
+
+            frmStart.cmdRegister.PerformClick()
+            For intWait As Integer = 1 To 100
+                If IO.File.Exists(strOpened) Then Exit For
+                Threading.Thread.Sleep(50)
+            Next
+        Finally
+            Environment.SetEnvironmentVariable("PATH", strPath)
+        End Try
+
+        Assert.Null(exPurchase)
+        Assert.Equal("https://vendor.example" & vbLf, IO.File.ReadAllText(strOpened))
+    End Sub
+
 End Class
