@@ -52,7 +52,7 @@ Module Ui
                         If Not lstSeen.Contains(frmOpen) Then frmOpen.Dispose()
                     ElseIf queSteps.Count > 0 AndAlso frmOpen.Visible AndAlso Not lstSeen.Contains(frmOpen) AndAlso queSteps.Peek().Matches(frmOpen) Then
                         ' Acts a tick after the window shows, as a user would see it (after the program's own timers).
-                        If lstShown.Contains(frmOpen) = False Then lstShown.Add(frmOpen) : Continue For
+                        If Not lstShown.Contains(frmOpen) Then lstShown.Add(frmOpen) : Continue For
                         lstSeen.Add(frmOpen)
                         ' Posted, so a step that opens a window of its own leaves this timer running.
                         frmOpen.BeginInvoke(queSteps.Dequeue().Act, frmOpen)
