@@ -277,9 +277,9 @@ Public Class frmSettingServers
 
         Dim intValue As Integer
 
-        intValue = Controls.Item(IPText).Text
-
-        If intValue > 255 Then
+        If Not Integer.TryParse(Controls.Item(IPText).Text, intValue) Then
+            Return False        'No, not a number !
+        ElseIf intValue > 255 Then
             Return False        'No, not valid !
         ElseIf intValue < 0 Then
             Return False        'No, not valid !

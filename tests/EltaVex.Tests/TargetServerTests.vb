@@ -41,15 +41,17 @@ Public Class TargetServerTests
         Assert.Equal(strBefore, IO.File.ReadAllText(strLogFilePathText))
     End Sub
 
-    <Fact>
-    Public Sub TargetServers_AnOctetOver255_IsRefusedAndKeepsTheDialogOpen()
+    <Theory>
+    <InlineData("256")>
+    <InlineData("ab")>
+    Public Sub TargetServers_AnOctetOver255OrNotANumber_IsRefusedAndKeepsTheDialogOpen(strOctet As String)
         Dim frmStart As EltaVex.frmMain = StartProgram("127.0.0.1", "127.0.0.2", "127.0.0.3")
         Dim frmDialog As EltaVex.frmSettingServers = Nothing
         Dim objSeen As New MessageSeen
         Dim blnStillOpen As Boolean
         WhenWindowsOpen(OnWindow(Of EltaVex.frmSettingServers)(Sub(frmServers)
                                                                    frmDialog = frmServers
-                                                                   frmServers.txtIP0B.Text = "256"
+                                                                   frmServers.txtIP0B.Text = strOctet
                                                                    frmServers.Close()
                                                                End Sub),
                         OnMessage(objSeen, Sub()

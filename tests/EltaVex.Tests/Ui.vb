@@ -37,11 +37,13 @@ Module Ui
 
     ''' <summary>
     ''' Runs the steps in order, each on the next new window it matches; after 20 seconds it closes
-    ''' whatever opened, so a step that never matches fails its test instead of hanging it.
+    ''' whatever opened, so a step that never matches, or one that throws, fails its test instead of
+    ''' hanging it.
     ''' </summary>
     Public Sub WhenWindowsOpen(ParamArray steps() As WindowStep)
         Dim queSteps As New Queue(Of WindowStep)(steps)
-        Dim lstSeen As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim lstBefore As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim lstSeen As New List(Of Form)(lstBefore)
         Dim lstShown As New List(Of Form)
         Dim datDeadline As Date = Now.AddSeconds(20)
         Dim tmrWatch As New Timer With {.Interval = 50}
@@ -49,7 +51,7 @@ Module Ui
             Sub()
                 For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If Now > datDeadline Then
-                        If Not lstSeen.Contains(frmOpen) Then frmOpen.Dispose()
+                        If Not lstBefore.Contains(frmOpen) Then frmOpen.Dispose()
                     ElseIf queSteps.Count > 0 AndAlso frmOpen.Visible AndAlso Not lstSeen.Contains(frmOpen) AndAlso queSteps.Peek().Matches(frmOpen) Then
                         ' Acts a tick after the window shows, as a user would see it (after the program's own timers).
                         If Not lstShown.Contains(frmOpen) Then lstShown.Add(frmOpen) : Continue For
