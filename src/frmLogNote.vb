@@ -6,6 +6,7 @@ Public Class frmLogNote
     End Sub
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
-        Me.Close()
+        ' OK tells the log window to write the note; Cancel and the close box leave it Cancel.
+        Me.DialogResult = DialogResult.OK
     End Sub
 End Class

@@ -52,8 +52,8 @@ Public Class frmLogView
         LogNote.Top = Me.Top + 30
         LogNote.ShowDialog()
 
-        ' Empty text means Cancel was pressed or nothing was typed, so nothing is written.
-        If LogNote.MemoEditLogNote.Text <> "" Then
+        ' Only Save writes the note, and only if something was typed.
+        If LogNote.DialogResult = DialogResult.OK AndAlso LogNote.MemoEditLogNote.Text <> "" Then
             LogWriteNote(LogNote.MemoEditLogNote.Text)
         End If
 

@@ -72,13 +72,15 @@ Public Class StartAndLogTests
         Assert.Equal(frmLog.meLogView.Text.Length, frmLog.meLogView.SelectionStart)
     End Sub
 
-    <Fact>
-    Public Sub AddANote_Cancel_WritesNothing()
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub AddANote_CancelOrTheCloseBox_WritesNothing(blnCancel As Boolean)
         StartProgram("127.0.0.1", "127.0.0.2", "127.0.0.3").cmdLogView.PerformClick()
         Dim strBefore As String = IO.File.ReadAllText(strLogFilePathText)
         WhenWindowsOpen(OnWindow(Of EltaVex.frmLogNote)(Sub(frmNote)
                                                             frmNote.MemoEditLogNote.Text = "Not this one"
-                                                            frmNote.cmdCancel.PerformClick()
+                                                            If blnCancel Then frmNote.cmdCancel.PerformClick() Else frmNote.Close()
                                                         End Sub))
 
         Forms.frmLogView.cmdAddANote.PerformClick()
